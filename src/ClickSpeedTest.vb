@@ -10,10 +10,11 @@ Public Class ClickSpeedTest
         ' Non-numeric duration text makes CInt throw, and the click is ignored.
         Try
             dur = CInt(txtDuration.Text)
-            If dur = 0 Then
+            If dur <= 0 Then
                 btnClick.Enabled = False
             Else
-                durMEM = dur
+                ' The seconds left plus those passed: the chosen test length, kept for Reset.
+                durMEM = dur + durR
                 clicks += 1
                 txtClicks.Text = clicks
 
@@ -31,8 +32,7 @@ Public Class ClickSpeedTest
         txtClicks.Text = "0"
         txtCpm.Text = ""
         txtCps.Text = ""
-        ' durR holds the elapsed seconds, restoring the previous test length.
-        txtDuration.Text = durR
+        txtDuration.Text = durMEM
         clicks = 0
         dur = durMEM
         durR = 0

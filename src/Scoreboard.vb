@@ -100,7 +100,7 @@ Public Class Scoreboard
                 secondsMEM = 60
             End If
 
-            If seconds <= 0 And minutes <= 0 Then
+            If minutes < 0 Or (seconds <= 0 And minutes <= 0) Then
                 MessageBox.Show("Please choose the duration of the match!", "Error")
             Else
                 Timer1.Start()

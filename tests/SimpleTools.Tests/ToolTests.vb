@@ -43,17 +43,30 @@ Public Class ToolTests
             Assert.Equal("", form.txtCps.Text)
             Assert.Equal("", form.txtCpm.Text)
             Assert.True(form.btnClick.Enabled)
+
+            ' Reset partway through a test brings back its length, not the seconds that passed.
+            form.btnClick.PerformClick()
+            Tick(form.Timer1)
+            form.btnClick.PerformClick()
+            form.btnReset.PerformClick()
+            Assert.Equal("2", form.txtDuration.Text)
         End Using
     End Sub
 
     <Fact>
-    Public Sub ClickSpeedTestRejectsZeroAndNonNumericDurations()
+    Public Sub ClickSpeedTestRejectsZeroNegativeAndNonNumericDurations()
         Using form As New ClickSpeedTest()
             form.Show()
             form.txtDuration.Text = "abc"
             form.btnClick.PerformClick()
             Assert.Equal("0", form.txtClicks.Text)
             Assert.False(form.Timer1.Enabled)
+
+            form.txtDuration.Text = "-3"
+            form.btnClick.PerformClick()
+            Assert.False(form.btnClick.Enabled)
+            Assert.False(form.Timer1.Enabled)
+            form.btnReset.PerformClick()
 
             form.txtDuration.Text = "0"
             form.btnClick.PerformClick()
