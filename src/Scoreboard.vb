@@ -74,8 +74,8 @@ Public Class Scoreboard
 
             'This is needed to save the basic user input, because when "minutes" and "seconds" reaches 0
             'there will be no way of retrieving the information that the user has given.
-            minutesMEM = CInt(txtMinutes.Text)
-            secondsMEM = CInt(txtSeconds.Text)
+            minutesMEM = minutes
+            secondsMEM = seconds
 
             'This part of the code will convert for example 9 seconds into 09 seconds. If seconds reaches "0",
             'then it won't show just "0" on the screen, but also "00".
