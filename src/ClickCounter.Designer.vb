@@ -39,7 +39,7 @@ Partial Class ClickCounter
         Me.txtClicks.Name = "txtClicks"
         Me.txtClicks.ReadOnly = True
         Me.txtClicks.Size = New System.Drawing.Size(490, 109)
-        Me.txtClicks.TabIndex = 12321213
+        Me.txtClicks.TabIndex = 0
         Me.txtClicks.TabStop = False
         Me.txtClicks.Text = "0"
         Me.txtClicks.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
